@@ -92,7 +92,7 @@ Public Class SendPacket
     End Function
 
     Private Function CalcCheckSum(ByRef aByte As List(Of Byte)) As Byte()
-        Dim BChrCS As Byte
+        Dim BChrCS As Integer
         Dim aByteCheckSum(1) As Byte
         Dim i As Integer
 

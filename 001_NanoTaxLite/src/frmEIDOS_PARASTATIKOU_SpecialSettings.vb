@@ -55,7 +55,7 @@ Public Class frmEIDOS_PARASTATIKOU_SpecialSettings
             End If
 
             Me.numEIDOS_start.Value = .ArithmosEidous_startsWith
-            Me.txtEIDOS_start_letter.Text = .ArithmosEidous_startsWith
+            Me.txtEIDOS_start_letter.Text = .ArithmosEidous_StartsAfterletter
 
             ' Only this one radio exists for the series, so False just leaves it unchecked.
             If .Seira_AfterArithmos = True Then
@@ -126,7 +126,7 @@ Public Class frmEIDOS_PARASTATIKOU_SpecialSettings
             .ArithmosEidous_startsWith = Me.numEIDOS_start.Value
             .ArithmosEidous_ends_withNumber = Me.rdbtnEIDOS_Ends_After.Checked
             .ArithmosEidous_ends_with = Me.txtEIDOS_Ends_With.Text
-            .ArithmosEidous_startsWith = Me.txtEIDOS_start_letter.Text
+            .ArithmosEidous_StartsAfterletter = Me.txtEIDOS_start_letter.Text
             .ArithmosEidous_startsWithNumber = Me.rdbtnEIDOS_start_X.Checked
             .Arithmos_EndsWithnumber = Me.rdbtnARITHMOS_ends_after.Checked
             .Arithmos_startsWithNumber = Me.rdbtnARITHMOS_start_x.Checked

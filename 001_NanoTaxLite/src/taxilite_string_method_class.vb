@@ -144,20 +144,15 @@ Public Class taxilite_string_method_Functions
         While ind_Char < input_Char_Array.Length
 
             ' Only the first field rule in OrderdList is used to find where an entry starts, so
-            ' the list must hold at least one entry.
-            Select Case Start_End_Class.FindStart(input_Char_Array, _
+            ' the list must hold at least one entry. FindStart moves ind_Char past what it read.
+            Dim found As Start_End_Class.FindResult = Start_End_Class.FindStart(input_Char_Array, _
                                            ind_Char, _
                                            Start_End_Class.Function_Start_end_powers.Is_Taxes_Lithth_Class, _
-                                           _taxilite_string_method_class.OrderdList(0), Nothing).found
+                                           _taxilite_string_method_class.OrderdList(0), Nothing)
+            _Eidl_Lithth_Class = found.eidos_lithth_class
+            Select Case found.found
 
                 Case True
-                    ' This repeats the call above with the same arguments to read the entry it
-                    ' found.
-                    _Eidl_Lithth_Class = Start_End_Class.FindStart(input_Char_Array, _
-                                                                   ind_Char, _
-                                                                   Start_End_Class.Function_Start_end_powers.Is_Taxes_Lithth_Class, _
-                                                                   _taxilite_string_method_class.OrderdList(0), Nothing).eidos_lithth_class
-
                     onomasia_eidous_grammh = EIDH_LIXEWN_Functions.Find_onomasia_parastatikou(recog_eidl_class.eidos_lithth(_Eidl_Lithth_Class, eidos_parastatikou_pinakas), eidos_parastatikou_pinakas)
 
                     'Έχει Βρεθεί ο Λήπτης, βρες το Είδος του
@@ -176,7 +171,7 @@ Public Class taxilite_string_method_Functions
 
         End While
 
-        Return Recognize_String
+        Return New classE(EidlitesRecognized)
     End Function
 
 

@@ -32,8 +32,8 @@ Public Class winStatus
         ' Set before any image is added, because changing ImageSize empties the list. Red ends up
         ' at index 0, yellow at 1.
         Me.ImageList1.ImageSize = New System.Drawing.Size(24, 24)
-        Me.ImageList1.Images.Add(System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\" & "lamp_red.png"))
-        Me.ImageList1.Images.Add(System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\" & "lamp_yellow.png"))
+        Me.ImageList1.Images.Add(System.Drawing.Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "lamp_red.png")))
+        Me.ImageList1.Images.Add(System.Drawing.Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "lamp_yellow.png")))
 
         ShowStatus()
 
@@ -43,20 +43,20 @@ Public Class winStatus
     ''' harmless.
     ''' </summary>
     Private Sub ShowStatus()
-        Me.FatalError.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.FatalError)
-        Me.PrinterONLINE.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.PrinterONLINE)
-        Me.FiscalUnitONLINE.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.FiscalUnitONLINE)
-        Me.DeviceIsBusy.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.DeviceIsBusy)
-        Me.UserOperationInProggress.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.UserOperationInProggress)
-        Me.SignatureInProgress.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.SignatureInProgress)
-        Me.MaxSignatureInADayLimitReached.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.MaxSignatureInADayLimitReached)
-        Me.PrinterPaperEnd.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.PrinterPaperEnd)
-        Me.BatteryGood.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.BatteryGood)
-        Me.CMOS_Reset.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.CMOS_Reset)
-        Me.RecoverInProgress.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.RecoverInProgress)
-        Me.FiscalWarning.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.FiscalWarning)
-        Me.ZLimitReached.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.ZLimitReached)
-        Me.OpenDay.Checked = NanoTaxLite.FiscalDevice.StatParameter(Status1.OpenDay)
+        Me.FatalError.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.FatalError))
+        Me.PrinterONLINE.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.PrinterONLINE))
+        Me.FiscalUnitONLINE.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.FiscalUnitONLINE))
+        Me.DeviceIsBusy.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.DeviceIsBusy))
+        Me.UserOperationInProggress.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.UserOperationInProggress))
+        Me.SignatureInProgress.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status2.SignatureInProgress))
+        Me.MaxSignatureInADayLimitReached.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status2.MaxSignatureInADayLimitReached))
+        Me.PrinterPaperEnd.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.PrinterPaperEnd))
+        Me.BatteryGood.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.BatteryGood))
+        Me.CMOS_Reset.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status1.CMOS_Reset))
+        Me.RecoverInProgress.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status2.RecoverInProgress))
+        Me.FiscalWarning.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status2.FiscalWarning))
+        Me.ZLimitReached.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status2.ZLimitReached))
+        Me.OpenDay.Checked = NanoTaxLite.FiscalDevice.StatParameter(NameOf(Status2.OpenDay))
         ' Connection state comes from the device itself, not from the status flags.
         Me.rdbtnConnected.Checked = NanoTaxLite.FiscalDevice.DeviceConnected
     End Sub
@@ -66,7 +66,7 @@ Public Class winStatus
         ShowStatus()
     End Sub
 #End Region
-    Private Sub btnShowLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnShowLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowLog.Click
         NanoTaxLite.FiscalDevice.ShowLogFile()
     End Sub
 

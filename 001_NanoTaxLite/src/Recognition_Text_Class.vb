@@ -3,7 +3,7 @@
 ''' added later is copied with no change to Clone.
 ''' </summary>
 <Serializable()>
-Public Class Recognition_Text_Class_OLD
+Public Class Recognition_Text_Class
     Implements ICloneable
 
     Public Property stathero As Boolean = True
@@ -48,6 +48,42 @@ Public Class Recognition_Text_Class_OLD
     Public Function Clone() As Object Implements System.ICloneable.Clone
         Return MemberwiseClone()
     End Function
+
+    ''' <summary>
+    ''' How the number and series of a document type are read: where the type's number and the
+    ''' document number start and end, and which of them are checked.
+    ''' </summary>
+    <Serializable()>
+    Public Class EidosParastatikouExtended
+        Public Property active_setting As Boolean
+        Public Property Check_ARITHMOS As Boolean
+        Public Property Check_SEIRA As Boolean
+        Public Property Seira_AfterArithmos As Boolean
+
+        Public Property Arithmos_startsWithNumber As Boolean = True
+        Public Property Arithmos_StartsWith As Integer
+        Public Property Arithmos_StartsAfterletter As String = ""
+        Public Property Arithmos_EndsWithnumber As Boolean = True
+        Public Property Arithmos_Ends_After As Integer
+        Public Property Arithmos_Ends_With As String = ""
+
+        Public Property ArithmosEidous_startsWithNumber As Boolean = True
+        Public Property ArithmosEidous_startsWith As Integer
+        Public Property ArithmosEidous_StartsAfterletter As String = ""
+        Public Property ArithmosEidous_ends_withNumber As Boolean = True
+        Public Property ArithmosEidous_Ends_After As Integer
+        Public Property ArithmosEidous_ends_with As String = ""
+    End Class
+End Class
+
+''' <summary>
+''' Where a field was found in a document's text: its line, its first column and its length.
+''' </summary>
+<Serializable()>
+Public Class Find_pos
+    Public Property Line As Integer
+    Public Property Column As Integer
+    Public Property Length As Integer
 End Class
 
 Public Class Recognition_Text_Class_Functions
