@@ -96,6 +96,9 @@ Public Class winHeaders2
       Me.headerLines(5) = New HeaderLine(Me.txt6.Text, Me.chkWidth6.Checked, Me.chkHeight6.Checked)
     End If
   End Sub
+  Private Sub winHeaders2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    FillForm()
+  End Sub
   Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
     Me.lblStat.Text = ""
     Dim loaded() As HeaderLine

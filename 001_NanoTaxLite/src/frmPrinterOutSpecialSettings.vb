@@ -5,6 +5,12 @@ Public Class frmPrinterOutSpecialSettings
         ' leaves no orientation option selected when the dialog opens.
         rdbtnSameAsInput.Checked = False
     End Sub
+    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOK.Click
+        Me.DialogResult = DialogResult.OK
+    End Sub
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
+        Me.DialogResult = DialogResult.Cancel
+    End Sub
     Private Sub frmPrinterOutSpecialSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
