@@ -8,16 +8,16 @@ Imports System.Xml.Serialization
 ''' </summary>
 Public Class HeaderLine
   Public Text As String = ""
-  Public MultipleWidth As Byte = 1
-  Public MultipleHeight As Byte = 1
+  Public MultipleWidth As Boolean
+  Public MultipleHeight As Boolean
 
   Public Sub New()
   End Sub
 
   Public Sub New(ByVal text As String, ByVal doubleWidth As Boolean, ByVal doubleHeight As Boolean)
     Me.Text = text
-    Me.MultipleWidth = If(doubleWidth, 2, 1)
-    Me.MultipleHeight = If(doubleHeight, 2, 1)
+    Me.MultipleWidth = doubleWidth
+    Me.MultipleHeight = doubleHeight
   End Sub
 
   Private Shared Function FileOf(ByVal saved As Boolean) As String
