@@ -18,6 +18,7 @@ Public Class WindowTests
         win.txt2.Text = "odos 1"
         win.chkHeight2.Checked = True
         win.txt3.Text = ""
+        win.txt6.Text = "six"
         win.chkWidth6.Checked = True
         win.btnSave.PerformClick()
         win.btnCancel.PerformClick()
