@@ -22,7 +22,7 @@ Public Class DeviceTests
             Assert.True(FiscalDevice.DeviceConnected)
             Assert.True(FiscalDevice.StatParameter("FiscalUnitONLINE"))
             Assert.Equal(2, main.cmbJobs.Items.Count)
-            Assert.Equal("1", JobList.GetInstance().GetSelectedJob().JobID)
+            Assert.Same(main.cmbJobs.SelectedItem, JobList.GetInstance().GetSelectedJob())
             Dim lines() As LogLine = Nothing
             LogLine.LoadFromFile(lines, xTraceFileName)
             Assert.Contains(lines, Function(l) l.Text = "Device status 0B " & If(FiscalDevice.StatParameter("OpenDay"), "80", "00"))

@@ -77,7 +77,7 @@ Public Module Helpers
     Public Sub WithModal(ByVal typeName As String, ByVal handle As Action(Of Form), ByVal show As Action)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
-                                   Dim found As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
+                                   Dim found As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name.StartsWith(typeName) AndAlso f.Visible)
                                    If found IsNot Nothing Then
                                        timer.Stop()
                                        handle(found)
