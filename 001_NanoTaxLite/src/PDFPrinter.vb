@@ -36,6 +36,7 @@ Public Class PDFPrinter
         Me.Settings = settings
         Me.PrinterOutSettings = settings.DocumentPrinter.PrinterOut
         PDFFilePath = filepath
+        FontResolver.Install()
     End Sub
 
 
@@ -159,7 +160,7 @@ Public Class PDFPrinter
                 'CASE FOR IMAGES SIGNATURE AND COPIES
                 Dim img As XImage
                 img = XImage.FromStream(most.oDroidSans) 'MEMORY STREAM
-                gr.DrawImage(img, (most.point.pointf.X + PHYSICALOFFSETX + PrinterOutSettings.DevCaps_MarginLeft) * convX, (most.point.pointf.Y + PHYSICALOFFSETY + PrinterOutSettings.DevCaps_MarginTop) * convY, 100 * convX, 0)
+                gr.DrawImage(img, (most.point.pointf.X + PHYSICALOFFSETX + PrinterOutSettings.DevCaps_MarginLeft) * convX, (most.point.pointf.Y + PHYSICALOFFSETY + PrinterOutSettings.DevCaps_MarginTop) * convY, 100 * convX, 100 * convX * img.PixelHeight / img.PixelWidth)
             End If
         Next
     End Sub
