@@ -219,6 +219,7 @@ Public Class winHeaders2
   ''' Shared by all six boxes; headings are kept in capitals.
   ''' </summary>
   Private Sub txt1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt1.TextChanged, txt2.TextChanged, txt3.TextChanged, txt4.TextChanged, txt5.TextChanged, txt6.TextChanged
+    Dim caret As Integer = sender.SelectionStart
     If sender Is Me.txt1 Then
       If Me.txt1.Text.Length <> 0 Then
         Me.txt1.Text = Me.txt1.Text.ToUpper
@@ -249,5 +250,6 @@ Public Class winHeaders2
         Me.txt6.Text = Me.txt6.Text.ToUpper
       End If
     End If
+    sender.SelectionStart = caret
   End Sub
 End Class

@@ -18,7 +18,9 @@ Public Class WindowTests
         win.txt2.Text = "odos 1"
         win.chkHeight2.Checked = True
         win.txt3.Text = ""
-        win.txt6.Text = "six"
+        For Each typed As Char In "my shop 12"
+            win.txt6.SelectedText = typed
+        Next
         win.chkWidth6.Checked = True
         win.btnSave.PerformClick()
         win.btnCancel.PerformClick()
@@ -36,6 +38,7 @@ Public Class WindowTests
             Assert.Equal("ODOS 1", win.txt2.Text)
             Assert.True(win.chkHeight2.Checked)
             Assert.Equal("", win.txt3.Text)
+            Assert.Equal("MY SHOP 12", win.txt6.Text)
             Assert.True(win.chkWidth6.Checked)
         Finally
             win.Close()

@@ -1,6 +1,8 @@
-// Calls each public call of RemoteDriver and RemoteDriverV2 against the signing host on this
-// machine and prints what comes back. Usage: Example [host-executable]; with the host's path,
-// RemoteDriverV2 also restarts the host with a new fiscal folder (SetDeviceConfig), and closes it.
+// Calls RemoteDriver's signature, QR, status, X and Z calls and RemoteDriverV2's signature, ping,
+// device info, X and Z calls against the signing host on this machine and prints what comes back.
+// Usage: Example [host-executable]; with the host's path, RemoteDriverV2 also restarts the host with
+// a new fiscal folder (SetDeviceConfig), signs once more and pings with AutoManageHostLifetime on.
+// It does not call TerminateHost: the restarted host keeps running.
 using NanoTaxRemote;
 
 var eData = new EData
