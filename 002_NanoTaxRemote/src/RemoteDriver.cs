@@ -90,7 +90,7 @@ namespace NanoTaxRemote
             ms.Write(BitConverter.GetBytes(signBytes.Length), 0, 4);
             ms.Write(signBytes, 0, signBytes.Length);
             var fields = eData.To17FieldsArray();
-            var fieldBytes = Encoding.ASCII.GetBytes(String.Join("/", fields));
+            var fieldBytes = Encoding.UTF8.GetBytes(String.Join("/", fields));
             ms.Write(BitConverter.GetBytes(fieldBytes.Length), 0, 4);
             ms.Write(fieldBytes, 0, fieldBytes.Length);
 
@@ -382,6 +382,20 @@ namespace NanoTaxRemote
                     return null;
                 }
 
+                // The prefix may arrive in pieces; a connection closed before all four bytes gives
+                // no reply.
+                int got = await taskRead;
+                while (got > 0 && got < 4)
+                {
+                    int more = await stream.ReadAsync(lenBuffer, got, 4 - got, cancel.Token);
+                    got = more > 0 ? got + more : 0;
+                }
+
+                if (got == 0)
+                {
+                    return null;
+                }
+
                 // The length prefix is decoded in host byte order, matching how requests are
                 // framed.
                 int size = BitConverter.ToInt32(lenBuffer, 0);
@@ -398,9 +412,9 @@ namespace NanoTaxRemote
                 while (received.Length < size)
                 {
                     int count = (int)Math.Min(chunk.Length, size - received.Length);
-                    // No timeout applies to these body reads; a stream that stalls midway can wait
-                    // here without limit.
-                    int read = await stream.ReadAsync(chunk, 0, count);
+                    // The body reads share the reply's timeout; a stream that stalls midway is
+                    // cancelled and gives no reply.
+                    int read = await stream.ReadAsync(chunk, 0, count, cancel.Token);
                     // Zero bytes read means the peer closed the connection before the full reply
                     // arrived.
                     if (read <= 0)
@@ -440,6 +454,7 @@ namespace NanoTaxRemote
                 }
 
                 tmpSock.ReceiveTimeout = this.Timeout;
+                this.socket?.Dispose();
                 this.socket = tmpSock;
 
                 return true;

@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Diagnostics;
 using System.Text;
 using System.Threading;
+using System.Text.RegularExpressions;
 using System.Threading.Tasks;
 using System.Net.WebSockets;
 using System.Linq;
@@ -66,12 +67,14 @@ namespace NanoTaxRemote
 
         public void TerminateHost()
         {
-            // Starts the executable before killing the first "NanoTaxLite" process it finds.
-            Process.Start(NanotaxExePath);
+            // Kills every "NanoTaxLite" process it finds.
             var p = Process.GetProcessesByName("NanoTaxLite");
             if (p.Length > 0)
             {
-                p[0].Kill();
+                foreach (var host in p)
+                {
+                    host.Kill();
+                }
             }
         }
         public async Task<ReplyCode> RequestZAsync()
@@ -95,7 +98,9 @@ namespace NanoTaxRemote
                 return ReplyCode.Timeout;
             }
             var reply = await ParseReplyAsync(cancel);
-            // A null reply makes Equals throw NullReferenceException.
+            // ParseReplyAsync returns null when the deadline passed just after the reply arrived.
+            if (reply == null)
+                return ReplyCode.Timeout;
             if (reply.Equals("ok") == false)
                 return GetReplyCode(reply);
             return ReplyCode.Success;
@@ -119,6 +124,8 @@ namespace NanoTaxRemote
                 return ReplyCode.Timeout;
             }
             var reply = await ParseReplyAsync(cancel);
+            if (reply == null)
+                return ReplyCode.Timeout;
             if (reply.Equals("ok") == false)
                 return GetReplyCode(reply);
             return ReplyCode.Success;
@@ -187,7 +194,7 @@ namespace NanoTaxRemote
             var reply = await ParseReplyAsync(cancel);
             if (reply == null)
                 return ReplyCode.Timeout;
-            // An "ERR;" reply that GetReplyCode does not recognise is still returned as Success.
+            // A reply other than "ok" that GetReplyCode does not recognise is returned as Unknown.
             if (reply.Equals("ok") == false)
                 return GetReplyCode(reply);
             return ReplyCode.Success;
@@ -198,12 +205,15 @@ namespace NanoTaxRemote
             {
                 throw new Exception("You must set NanotaxExePath property before invoke this method");
             }
-            // Kills the first matching host process, then polls once per second until no
-            // "NanoTaxLite" process remains, with no upper limit on the wait.
+            // Kills every host process, then polls once per second until no "NanoTaxLite" process
+            // remains, with no upper limit on the wait.
             var p = Process.GetProcessesByName("NanoTaxLite");
             if (p.Length > 0)
             {
-                p[0].Kill();
+                foreach (var host in p)
+                {
+                    host.Kill();
+                }
                 while (p != null && p.Length > 0)
                 {
                     await Task.Delay(1000);
@@ -225,7 +235,9 @@ namespace NanoTaxRemote
                 parameters.Add("-headless" + (deviceConfiguration.Headless == true ? "on" : "off"));
             if (deviceConfiguration.UploadUrl?.Length > 0)
                 parameters.Add("-uploadurl" + deviceConfiguration.UploadUrl);
-            Process.Start(NanotaxExePath, string.Join(" ", parameters));
+            // Each switch is quoted so that a value with spaces stays one argument; backslashes
+            // before the closing quote are doubled so that they don't escape it.
+            Process.Start(NanotaxExePath, string.Join(" ", parameters.Select(a => "\"" + Regex.Replace(a, @"(\\+)$", "$1$1") + "\"")));
             // Fixed three-second pause to give the host time to start; nothing confirms it is
             // listening.
             await Task.Delay(3000);
@@ -275,9 +287,12 @@ namespace NanoTaxRemote
         {
             if (!string.IsNullOrEmpty(NanotaxExePath))
             {
-                // Starts the executable on every call, even when the host is already running; the
-                // result reports whether a "NanoTaxLite" process exists afterwards.
-                Process.Start(NanotaxExePath);
+                // Starts the executable only when no "NanoTaxLite" process runs; the result reports
+                // whether one exists afterwards.
+                if (Process.GetProcessesByName("NanoTaxLite").Length == 0)
+                {
+                    Process.Start(NanotaxExePath);
+                }
                 var p = Process.GetProcessesByName("NanoTaxLite");
                 return p.Length > 0;
             }
@@ -328,7 +343,7 @@ namespace NanoTaxRemote
         }
         /// <summary>
         /// Matches by prefix in a fixed order; "ERR;Z" is checked before the broader codes, and an
-        /// unmatched reply maps to Success.
+        /// unmatched reply maps to Unknown.
         /// </summary>
         private ReplyCode GetReplyCode(string reply)
         {
@@ -352,7 +367,7 @@ namespace NanoTaxRemote
             {
                 return ReplyCode.Disabled;
             }
-            return ReplyCode.Success;
+            return ReplyCode.Unknown;
         }
     }
 }

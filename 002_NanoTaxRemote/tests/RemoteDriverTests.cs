@@ -1,3 +1,5 @@
+using System.Net;
+using System.Net.Sockets;
 using NanoTaxRemote;
 using Xunit;
 
@@ -5,7 +7,7 @@ public class RemoteDriverTests : IDisposable
 {
     public static readonly EData Fields = new EData
     {
-        IssuerTIN = "123456789", CustomerTIN = "987654321", ReceiptType = "173", ReceiptSeriesType = "A",
+        IssuerTIN = "123456789", CustomerTIN = "987654321", VariousInfo = "ΠΕΛΑΤΗΣ ΑΘΗΝΑ", ReceiptType = "173", ReceiptSeriesType = "A",
         ReceiptNo = "7", NetA = 1234.5m, VAT_A = 296.28m, ReceiptTotal = 1530.78m, CurrencyType = "EUR",
     };
 
@@ -31,6 +33,8 @@ public class RemoteDriverTests : IDisposable
         Assert.NotEqual(text, withQR.Signature);
         Assert.Equal("NTL00000001", open.DeviceId);
         Assert.Equal(before.DailyNumberOfSignatures + 3, open.DailyNumberOfSignatures);
+        var kept = Directory.GetFiles(Path.Combine(Path.GetDirectoryName(Host.ExePath), "fiscal"), $"*{withFields.Split(';')[0]}.txt").Single();
+        Assert.Contains("/ΠΕΛΑΤΗΣ ΑΘΗΝΑ/", File.ReadAllText(kept));
 
         Assert.Equal("ok", await driver.RequestXAsync());
         Assert.Equal(open.DailyNumberOfSignatures, (await driver.RequestStatusAsync()).DailyNumberOfSignatures);
@@ -57,6 +61,40 @@ public class RemoteDriverTests : IDisposable
         var reply = await driver.RequestSignatureWithQRAsync("RECEIPT", Fields);
         Assert.StartsWith("ERR;Z", reply.Signature);
         Assert.Null(reply.QRCodeUrl);
+    }
+
+    [Fact]
+    public async Task RepliesAreReadWholeOrNotAtAll()
+    {
+        Host.Stop();
+        var service = new TcpListener(IPAddress.Loopback, 9403);
+        service.Start();
+        // An X report answered with these pieces, a moment apart; then the service closes or stalls.
+        async Task<string> XReport(bool close, params byte[][] pieces)
+        {
+            using var driver = new RemoteDriver("127.0.0.1") { Timeout = 1000 };
+            var reply = driver.RequestXAsync();
+            using var client = await service.AcceptTcpClientAsync();
+            await client.GetStream().ReadAsync(new byte[1]);
+            foreach (var piece in pieces)
+            {
+                await client.GetStream().WriteAsync(piece);
+                await Task.Delay(100);
+            }
+            if (close)
+                client.Client.Shutdown(SocketShutdown.Send);
+            return await reply.WaitAsync(TimeSpan.FromSeconds(10));
+        }
+        try
+        {
+            Assert.Equal("ok", await XReport(false, new byte[] { 2, 0 }, new byte[] { 0, 0, (byte)'o', (byte)'k' }));
+            Assert.Null(await XReport(true));
+            Assert.Null(await XReport(false, new byte[] { 5, 0, 0, 0, (byte)'o' }));
+        }
+        finally
+        {
+            service.Stop();
+        }
     }
 
     [Fact]

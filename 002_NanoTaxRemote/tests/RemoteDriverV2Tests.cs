@@ -1,3 +1,4 @@
+using System.Diagnostics;
 using NanoTaxRemote;
 using Xunit;
 
@@ -61,9 +62,10 @@ public class RemoteDriverV2Tests : IDisposable
     [Fact]
     public async Task SetDeviceConfigRestartsTheHostWithItsFiscalFolder()
     {
-        var folder = Path.Combine(Path.GetTempPath(), "nanotax-fiscal-" + Guid.NewGuid().ToString("N"));
+        var folder = Path.Combine(Path.GetTempPath(), "nanotax fiscal-" + Guid.NewGuid().ToString("N"));
+        Process.Start(Host.ExePath, "-listen127.0.0.2");
         using var driver = new RemoteDriverV2("127.0.0.1") { NanotaxExePath = Host.ExePath };
-        await driver.SetDeviceConfig(new DeviceConfiguration { FiscalFolder = folder, Headless = true, EnableTypeB = false });
+        await driver.SetDeviceConfig(new DeviceConfiguration { FiscalFolder = folder, Headless = true, EnableTypeB = false }).WaitAsync(TimeSpan.FromSeconds(30));
         Host.WaitListening();
 
         var reply = await driver.RequestSignatureAsync("RECEIPT IN NEW FOLDER", RemoteDriverTests.Fields);
@@ -80,14 +82,18 @@ public class RemoteDriverV2Tests : IDisposable
         using var driver = new RemoteDriverV2("127.0.0.1") { NanotaxExePath = Host.ExePath, AutoManageHostLifetime = true, Timeout = 15000 };
         Assert.Equal(ReplyCode.ConnectionError, await driver.QueryDeviceStatusAsync());
         Host.WaitListening();
+        var started = Process.GetProcessesByName("NanoTaxLite").Single();
         Assert.Equal(ReplyCode.Success, await driver.QueryDeviceStatusAsync());
+        Assert.Equal(started.Id, Process.GetProcessesByName("NanoTaxLite").Single().Id);
     }
 
     [Fact]
-    public void TerminateHostEndsTheRunningHost()
+    public void TerminateHostEndsTheRunningHosts()
     {
-        var running = System.Diagnostics.Process.GetProcessesByName("NanoTaxLite").Single();
+        Process.Start(Host.ExePath, "-listen127.0.0.2");
+        var running = Process.GetProcessesByName("NanoTaxLite");
         new RemoteDriverV2("127.0.0.1") { NanotaxExePath = Host.ExePath }.TerminateHost();
-        Assert.True(running.WaitForExit(5000));
+        Assert.All(running, host => Assert.True(host.WaitForExit(5000)));
+        Assert.Empty(Process.GetProcessesByName("NanoTaxLite"));
     }
 }
