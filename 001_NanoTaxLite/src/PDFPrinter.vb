@@ -68,7 +68,8 @@ Public Class PDFPrinter
                 Return True
             End If
         Catch ex As Exception
-
+            LogManager.GetInstance().AppendToLogFile(LogManager.PrepareExceptionString(ex), LogFileDestination.AppAndErrorLog)
+            Return False
         End Try
     End Function
 
@@ -91,6 +92,7 @@ Public Class PDFPrinter
             p.StartInfo.Verb = "print"
             p.StartInfo.Arguments = String.Concat("/t """, file, """ """, printerName, """")
             p.Start()
+            p.Dispose()
             Return True
         Catch ex As SystemException
             Return False

@@ -4,7 +4,7 @@ Public Class winHeaders2
   ''' Six slots at most, one per printed heading line; filled by btnRead_Click and rebuilt by
   ''' SaveChanges.
   ''' </summary>
-  Private headerLines() As HeaderLine
+  Private headerLines() As HeaderLine = New HeaderLine() {}
   ''' <summary>
   ''' Legge i parametri da file e rende il form coerente
   ''' </summary>
@@ -177,31 +177,44 @@ Public Class winHeaders2
         ' A double-width row holds half as many characters: 42 / 2 = 21.
         Me.txt1.MaxLength = 21
       End If
+    ElseIf sender Is Me.chkWidth1 Then
+      ' Back to single width: the full 42 again.
+      Me.txt1.MaxLength = 42
     End If
     If Me.chkWidth2.Checked Then
       If sender Is Me.chkWidth2 Then
         Me.txt2.MaxLength = 21
       End If
+    ElseIf sender Is Me.chkWidth2 Then
+      Me.txt2.MaxLength = 42
     End If
     If Me.chkWidth3.Checked Then
       If sender Is Me.chkWidth3 Then
         Me.txt3.MaxLength = 21
       End If
+    ElseIf sender Is Me.chkWidth3 Then
+      Me.txt3.MaxLength = 42
     End If
     If Me.chkWidth4.Checked Then
       If sender Is Me.chkWidth4 Then
         Me.txt4.MaxLength = 21
       End If
+    ElseIf sender Is Me.chkWidth4 Then
+      Me.txt4.MaxLength = 42
     End If
     If Me.chkWidth5.Checked Then
       If sender Is Me.chkWidth5 Then
         Me.txt5.MaxLength = 21
       End If
+    ElseIf sender Is Me.chkWidth5 Then
+      Me.txt5.MaxLength = 42
     End If
     If Me.chkWidth6.Checked Then
       If sender Is Me.chkWidth6 Then
         Me.txt6.MaxLength = 21
       End If
+    ElseIf sender Is Me.chkWidth6 Then
+      Me.txt6.MaxLength = 42
     End If
     If sender Is Me.chkWidth6 Then
       ' Rows 1 to 5 just lost double width, so they get the full 42 again.

@@ -10,13 +10,13 @@ Public Class ctrlInputFakelosParak
     End Sub
 
     Private Sub txtFileName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFileName.LostFocus
-        ' Only a truly empty box gets the default name. Text of spaces trims to nothing and is
-        ' saved as ".txt".
-        If Me.txtFileName.Text = String.Empty Then Me.txtFileName.Text = "length_return_file"
+        ' An empty box, or one of spaces only, gets the default name.
+        If Me.txtFileName.Text.Trim = String.Empty Then Me.txtFileName.Text = "length_return_file"
 
-        ' ".txt" is always appended: " myfile " becomes "myfile.txt", and "a.txt" becomes
-        ' "a.txt.txt".
-        Dim FILENAME As String = Me.txtFileName.Text.Trim & ".txt"
+        ' ".txt" is appended unless the name has it: " myfile " becomes "myfile.txt", and "a.txt"
+        ' stays "a.txt".
+        Dim FILENAME As String = Me.txtFileName.Text.Trim
+        If Not FILENAME.EndsWith(".txt", StringComparison.OrdinalIgnoreCase) Then FILENAME &= ".txt"
 
         Try
             Dim logman = LogManager.GetInstance()

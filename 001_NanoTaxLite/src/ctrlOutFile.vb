@@ -15,7 +15,7 @@ Public Class ctrlOutFile
 
     End Sub
 
-    Private Sub txtFileOutput_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFileOutput_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFileOutput.TextChanged
         ' Text that differs from the default name, after trimming, turns both controls black.
         ' Matching the default leaves their colors unchanged.
         If Me.txtFileOutput.Text.Trim <> Constants.DefaultOutFile Then

@@ -237,7 +237,7 @@ Partial Class ctrlOutPrinter
         'chkDraftPrinterOut
         '
         Me.chkDraftPrinterOut.AutoSize = True
-        Me.chkDraftPrinterOut.Location = New System.Drawing.Point(204, 423)
+        Me.chkDraftPrinterOut.Location = New System.Drawing.Point(299, 248)
         Me.chkDraftPrinterOut.Name = "chkDraftPrinterOut"
         Me.chkDraftPrinterOut.Size = New System.Drawing.Size(113, 17)
         Me.chkDraftPrinterOut.TabIndex = 40

@@ -13,10 +13,10 @@ Public Class PanelTests
         main.Show()
         Try
             Dim panel As ctrlInputFakelosParak = PanelOfMain(Of ctrlInputFakelosParak)(main)
-            panel.txtFileName.Text = " receipts "
+            panel.txtFileName.Text = " receipts.txt "
             LeaveControl(panel.txtFileName)
             main.cmbJobs.SelectedIndex = 1
-            panel.txtFileName.Text = ""
+            panel.txtFileName.Text = "   "
             LeaveControl(panel.txtFileName)
 
             Assert.Equal("length_return_file", panel.txtFileName.Text)

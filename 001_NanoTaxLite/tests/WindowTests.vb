@@ -15,6 +15,7 @@ Public Class WindowTests
         win.txt1.Text = "nano"
         win.btnCenter1.PerformClick()
         win.chkWidth1.Checked = False
+        Assert.Equal(42, win.txt1.MaxLength)
         win.txt2.Text = "odos 1"
         win.chkHeight2.Checked = True
         win.txt3.Text = ""
@@ -27,7 +28,6 @@ Public Class WindowTests
 
         Assert.Equal(New String(" "c, 19) & "NANO" & New String(" "c, 19), win.txt1.Text)
         Assert.Equal(21, win.txt6.MaxLength)
-        Assert.Equal(42, win.txt1.MaxLength)
 
         win = New winHeaders2()
         win.Show()
@@ -57,6 +57,24 @@ Public Class WindowTests
         FILES_FOLDER_NanoTaxLite = Path.Combine(FILES_FOLDER_NanoTaxLite, "missing")
         Assert.False(HeaderLine.Load(loaded))
         Assert.Equal("C", loaded(2).Text)
+
+        ' Neither saved nor factory lines: the window opens with empty rows, and nothing throws.
+        Dim factory As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HeaderLines.xml")
+        File.Move(factory, factory & ".hidden")
+        Dim thrown As Exception = Nothing
+        Dim onThrow As Threading.ThreadExceptionEventHandler = Sub(s, e) thrown = e.Exception
+        AddHandler Application.ThreadException, onThrow
+        Dim win As New winHeaders2()
+        Try
+            win.Show()
+            Assert.Null(thrown)
+            Assert.Equal("Error", win.lblStat.Text)
+            Assert.Equal("", win.txt1.Text)
+        Finally
+            RemoveHandler Application.ThreadException, onThrow
+            File.Move(factory & ".hidden", factory)
+            win.Close()
+        End Try
     End Sub
 
     <Fact>
