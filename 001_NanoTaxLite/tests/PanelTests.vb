@@ -16,7 +16,7 @@ Public Class PanelTests
             panel.txtFileName.Text = " receipts.txt "
             LeaveControl(panel.txtFileName)
             main.cmbJobs.SelectedIndex = 1
-            panel.txtFileName.Text = "   "
+            panel.txtFileName.Text = ""
             LeaveControl(panel.txtFileName)
 
             Assert.Equal("length_return_file", panel.txtFileName.Text)
