@@ -210,10 +210,7 @@ namespace NanoTaxRemote
             var p = Process.GetProcessesByName("NanoTaxLite");
             if (p.Length > 0)
             {
-                foreach (var host in p)
-                {
-                    host.Kill();
-                }
+                TerminateHost();
                 while (p != null && p.Length > 0)
                 {
                     await Task.Delay(1000);
