@@ -42,26 +42,26 @@ namespace NanoTaxRemote
         {
             // The culture is forced to a dot decimal separator and no grouping so every amount
             // reads like 1234.50, never 1.234,50 or 1,234.50.
-            var dummyCulture = new CultureInfo("el-GR");
-            dummyCulture.NumberFormat.NumberDecimalDigits = 2;
-            dummyCulture.NumberFormat.NumberDecimalSeparator = ".";
-            dummyCulture.NumberFormat.NumberGroupSeparator = "";
+            var amountCulture = new CultureInfo("el-GR");
+            amountCulture.NumberFormat.NumberDecimalDigits = 2;
+            amountCulture.NumberFormat.NumberDecimalSeparator = ".";
+            amountCulture.NumberFormat.NumberGroupSeparator = "";
 
             // Field order is the wire order: six text fields, five net amounts, four VAT amounts,
             // the total, then currency. Null text fields become empty entries once joined with
             // slashes.
             return new string[17] {IssuerTIN, CustomerTIN, VariousInfo,
                                    ReceiptType, ReceiptSeriesType, ReceiptNo,
-                                   NetA.ToString("N2", dummyCulture),
-                                   NetB.ToString("N2", dummyCulture),
-                                   NetC.ToString("N2", dummyCulture),
-                                   NetD.ToString("N2", dummyCulture),
-                                   NetE.ToString("N2", dummyCulture),
-                                   VAT_A.ToString("N2", dummyCulture),
-                                   VAT_B.ToString("N2", dummyCulture),
-                                   VAT_C.ToString("N2", dummyCulture),
-                                   VAT_D.ToString("N2", dummyCulture),
-                                   ReceiptTotal.ToString("N2", dummyCulture),
+                                   NetA.ToString("N2", amountCulture),
+                                   NetB.ToString("N2", amountCulture),
+                                   NetC.ToString("N2", amountCulture),
+                                   NetD.ToString("N2", amountCulture),
+                                   NetE.ToString("N2", amountCulture),
+                                   VAT_A.ToString("N2", amountCulture),
+                                   VAT_B.ToString("N2", amountCulture),
+                                   VAT_C.ToString("N2", amountCulture),
+                                   VAT_D.ToString("N2", amountCulture),
+                                   ReceiptTotal.ToString("N2", amountCulture),
                                    CurrencyType };
         }
     }

@@ -57,9 +57,7 @@ namespace NanoTaxRemote
                 this.ClearInputBuffer();
                 this.socket.Client.Send(ms.ToArray());
 
-                string ret = await this.WaitAnswer();
-
-                return ret;
+                return await this.WaitAnswer();
             }
             catch (Exception)
             {
@@ -101,9 +99,7 @@ namespace NanoTaxRemote
                     this.ClearInputBuffer();
                     this.socket.Client.Send(ms.ToArray());
 
-                    string ret = await this.WaitAnswer();
-
-                    return ret;
+                    return await this.WaitAnswer();
                 }
                 catch (SocketException)
                 {
@@ -212,9 +208,7 @@ namespace NanoTaxRemote
                     // A Z report is a bare one-byte command with no payload.
                     this.socket.Client.Send(new byte[] { 3 });
 
-                    string ret = await this.WaitAnswer();
-
-                    return ret;
+                    return await this.WaitAnswer();
                 }
                 catch (SocketException)
                 {
@@ -251,9 +245,7 @@ namespace NanoTaxRemote
                     this.ClearInputBuffer();
                     this.socket.Client.Send(new byte[] { 4 });
 
-                    string ret = await this.WaitAnswer();
-
-                    return ret;
+                    return await this.WaitAnswer();
                 }
                 catch (SocketException)
                 {
@@ -338,8 +330,7 @@ namespace NanoTaxRemote
                 // Reads only what has already arrived; it never waits for more data.
                 if (this.socket.Available > 0)
                 {
-                    var rxsize = this.socket.Available;
-                    var buf = new byte[rxsize];
+                    var buf = new byte[this.socket.Available];
                     this.socket.Client.Receive(buf);
                 }
             }

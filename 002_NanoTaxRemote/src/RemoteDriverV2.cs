@@ -153,7 +153,7 @@ namespace NanoTaxRemote
             // ParseReplyAsync returns null when the deadline passed just after the full message
             // arrived.
             if (reply == null)
-                return new DeviceStatus { ReplyCode = ReplyCode.Timeout }; ;
+                return new DeviceStatus { ReplyCode = ReplyCode.Timeout };
             // Error replies start with "ERR;"; anything else must hold at least six '|'-separated
             // fields or indexing throws.
             if (reply.StartsWith("ERR;"))
@@ -290,8 +290,7 @@ namespace NanoTaxRemote
                 {
                     Process.Start(NanotaxExePath);
                 }
-                var p = Process.GetProcessesByName("NanoTaxLite");
-                return p.Length > 0;
+                return Process.GetProcessesByName("NanoTaxLite").Length > 0;
             }
             return false;
         }
