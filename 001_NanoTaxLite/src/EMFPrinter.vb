@@ -10,7 +10,7 @@ Public Class EMFPrinter
         Public damageCanvas As String = ""
         Public font As New ObjectFont
         Public point As New ObjectPoint
-        Public oDroidSans As MemoryStream
+        Public imageStream As MemoryStream
     End Class
 
     Public Class ObjectFont

@@ -146,23 +146,23 @@ Public Class PDFPrinter
         convX = 595 / PrinterOutSettings.DevCaps_HorizRes
         convY = 841 / PrinterOutSettings.DevCaps_VertRes
 
-        For Each most As EMFPrinter.my_ObjectOutput In EMF_RenderInfo.vObjects
+        For Each obj As EMFPrinter.my_ObjectOutput In EMF_RenderInfo.vObjects
             'CASE FOR TEXT PAIPS
-            If most.stringcanva.Length > 0 Then
+            If obj.stringcanva.Length > 0 Then
                 Dim rec As XRect
-                Dim rect As XFont
+                Dim font As XFont
 
-                rect = New XFont(most.font.FamilyName, most.font.Size * 2, XFontStyle.Regular)
+                font = New XFont(obj.font.FamilyName, obj.font.Size * 2, XFontStyle.Regular)
                 ' The device point, offset and margin are summed before scaling. For example, with
                 ' X = 100, margin 0 and convX = 0.12, left = 212 * 0.12 + 1/6 ≈ 25.6 points. The
                 ' width is measured with the same font, so the box fits one line.
-                rec = New XRect((most.point.pointf.X + PHYSICALOFFSETX + PrinterOutSettings.DevCaps_MarginLeft) * convX + 1 / 6, (most.point.pointf.Y + PHYSICALOFFSETY + PrinterOutSettings.DevCaps_MarginTop) * convY, gr.MeasureString(most.stringcanva, rect).Width, rect.Height)
-                gr.DrawString(most.stringcanva, rect, XBrushes.Black, rec, XStringFormats.TopLeft)
-            ElseIf Not most.damageCanvas.Length > 0 Then
+                rec = New XRect((obj.point.pointf.X + PHYSICALOFFSETX + PrinterOutSettings.DevCaps_MarginLeft) * convX + 1 / 6, (obj.point.pointf.Y + PHYSICALOFFSETY + PrinterOutSettings.DevCaps_MarginTop) * convY, gr.MeasureString(obj.stringcanva, font).Width, font.Height)
+                gr.DrawString(obj.stringcanva, font, XBrushes.Black, rec, XStringFormats.TopLeft)
+            ElseIf Not obj.damageCanvas.Length > 0 Then
                 'CASE FOR IMAGES SIGNATURE AND COPIES
                 Dim img As XImage
-                img = XImage.FromStream(most.oDroidSans) 'MEMORY STREAM
-                gr.DrawImage(img, (most.point.pointf.X + PHYSICALOFFSETX + PrinterOutSettings.DevCaps_MarginLeft) * convX, (most.point.pointf.Y + PHYSICALOFFSETY + PrinterOutSettings.DevCaps_MarginTop) * convY, 100 * convX, 100 * convX * img.PixelHeight / img.PixelWidth)
+                img = XImage.FromStream(obj.imageStream) 'MEMORY STREAM
+                gr.DrawImage(img, (obj.point.pointf.X + PHYSICALOFFSETX + PrinterOutSettings.DevCaps_MarginLeft) * convX, (obj.point.pointf.Y + PHYSICALOFFSETY + PrinterOutSettings.DevCaps_MarginTop) * convY, 100 * convX, 100 * convX * img.PixelHeight / img.PixelWidth)
             End If
         Next
     End Sub

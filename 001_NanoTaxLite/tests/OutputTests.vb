@@ -27,11 +27,11 @@ Public Class OutputTests
         pdf.EMF_RenderInfo = New EMFCapture.EMFInfo()
         Dim text As New EMFPrinter.my_ObjectOutput With {.stringcanva = "PAIPS ABC123"}
         text.point.pointf = New PointF(100, 200)
-        Dim image As New EMFPrinter.my_ObjectOutput With {.oDroidSans = New MemoryStream()}
+        Dim image As New EMFPrinter.my_ObjectOutput With {.imageStream = New MemoryStream()}
         image.point.pointf = New PointF(1000, 1000)
         Using bmp As New Bitmap(40, 20)
             Graphics.FromImage(bmp).Clear(Color.Black)
-            bmp.Save(image.oDroidSans, ImageFormat.Png)
+            bmp.Save(image.imageStream, ImageFormat.Png)
         End Using
         pdf.EMF_RenderInfo.vObjects.AddRange({text, image})
         Return pdf
