@@ -13,7 +13,7 @@ Public Class Recognition_text_function
             If Not row.IsNewRow Then pinakas.Add(New eidos_parastatikou_class With {.kod = CStr(row.Cells(0).Value), .onomasia = CStr(row.Cells(2).Value)})
         Next
 
-        Dim result As classE = New taxilite_string_method_Functions().Recognize_String(Main.Mark_code_s, New taxilite_string_method_class, pinakas)
+        Dim result As Recognition_Result_Class = New taxilite_string_method_Functions().Recognize_String(Main.Mark_code_s, New taxilite_string_method_class, pinakas)
         For Each entry As eidos_lithth_class In result.EidlitesRecognized
             LogManager.GetInstance().AppendToLogFile("Recognised: " & String.Join("/", entry.Pedia.Values), LogFileDestination.AppLog)
         Next

@@ -29,7 +29,7 @@ End Class
 ''' <summary>
 ''' The recognition's result: the entries recognised, in text order.
 ''' </summary>
-Public Class classE
+Public Class Recognition_Result_Class
     Public EidlitesRecognized As List(Of eidos_lithth_class)
 
     Public Sub New(ByVal recognized As List(Of eidos_lithth_class))

@@ -115,7 +115,7 @@ Public Class taxilite_string_method_Functions
 
     Public Function Recognize_String(ByRef input_str As String, _
                                      ByVal _taxilite_string_method_class As taxilite_string_method_class, _
-                                     ByVal eidos_parastatikou_pinakas As List(Of eidos_parastatikou_class)) As classE
+                                     ByVal eidos_parastatikou_pinakas As List(Of eidos_parastatikou_class)) As Recognition_Result_Class
 
         Dim EidlitesRecognized As New List(Of eidos_lithth_class) 'Δημιουργώ τη Λίστα με τους αναγνωρισμένους λήπτες
 
@@ -171,7 +171,7 @@ Public Class taxilite_string_method_Functions
 
         End While
 
-        Return New classE(EidlitesRecognized)
+        Return New Recognition_Result_Class(EidlitesRecognized)
     End Function
 
 
