@@ -42,9 +42,9 @@ Public Class SendPacket
 
         aFields.Add(FieldSeperator)
         ' s must be at most 255 characters, and each character's Asc code must be 0 to 255, or
-        ' Byte.Parse throws.
-        For i = 0 To Byte.Parse(s.Length.ToString) - 1
-            aFields.Add(Byte.Parse(Asc(s.Substring(i, 1))))
+        ' CByte throws.
+        For i = 0 To CByte(s.Length) - 1
+            aFields.Add(CByte(Asc(s.Substring(i, 1))))
         Next
     End Sub
 
@@ -74,7 +74,6 @@ Public Class SendPacket
     ''' between calls.
     ''' </summary>
     Public Function GetByteArray() As Byte()
-        Dim aByte As Byte()
         Dim NewBytes As List(Of Byte)
 
         NewBytes = New List(Of Byte)
@@ -83,8 +82,7 @@ Public Class SendPacket
         NewBytes.AddRange(aFields)
         NewBytes.Add(ETX)
         NewBytes.AddRange(CalcCheckSum(NewBytes))
-        aByte = NewBytes.ToArray
-        Return aByte
+        Return NewBytes.ToArray
     End Function
 
     Public Function GetPacketAsString() As String
@@ -103,8 +101,8 @@ Public Class SendPacket
 
         ' The last two decimal digits of the byte sum from STX through ETX, as ASCII. A sum of 123
         ' gives "2","3" (&H32, &H33).
-        aByteCheckSum(0) = Byte.Parse(((BChrCS Mod 100) \ 10) + &H30)
-        aByteCheckSum(1) = Byte.Parse((BChrCS Mod 10) + &H30)
+        aByteCheckSum(0) = CByte(((BChrCS Mod 100) \ 10) + &H30)
+        aByteCheckSum(1) = CByte((BChrCS Mod 10) + &H30)
 
         Return aByteCheckSum
     End Function

@@ -11,20 +11,17 @@ Public Class Status1
     ''' Each flag is read from one fixed bit position, 7 down to 0, of the status byte.
     ''' </summary>
     Public Sub New(ByVal b As Byte)
-        Dim bin As Byte
-
-        bin = b
         byt = b
 
 
-        DeviceIsBusy = TestBit(bin, 7)
-        FatalError = TestBit(bin, 6)
-        PrinterPaperEnd = TestBit(bin, 5)
-        CMOS_Reset = TestBit(bin, 4)
-        PrinterONLINE = TestBit(bin, 3)
-        UserOperationInProggress = TestBit(bin, 2)
-        FiscalUnitONLINE = TestBit(bin, 1)
-        BatteryGood = TestBit(bin, 0)
+        DeviceIsBusy = TestBit(b, 7)
+        FatalError = TestBit(b, 6)
+        PrinterPaperEnd = TestBit(b, 5)
+        CMOS_Reset = TestBit(b, 4)
+        PrinterONLINE = TestBit(b, 3)
+        UserOperationInProggress = TestBit(b, 2)
+        FiscalUnitONLINE = TestBit(b, 1)
+        BatteryGood = TestBit(b, 0)
 
 
     End Sub
@@ -46,16 +43,12 @@ Public Class Status2
     ''' object.
     ''' </summary>
     Public Sub New(ByVal b As Byte)
-        Dim bin As Byte
-        bin = b
-
-
-        OpenDay = TestBit(bin, 7)
-        SignatureInProgress = TestBit(bin, 6)
-        RecoverInProgress = TestBit(bin, 5)
-        FiscalWarning = TestBit(bin, 4)
-        MaxSignatureInADayLimitReached = TestBit(bin, 3)
-        ZLimitReached = TestBit(bin, 2)
+        OpenDay = TestBit(b, 7)
+        SignatureInProgress = TestBit(b, 6)
+        RecoverInProgress = TestBit(b, 5)
+        FiscalWarning = TestBit(b, 4)
+        MaxSignatureInADayLimitReached = TestBit(b, 3)
+        ZLimitReached = TestBit(b, 2)
         '0 i 1 bit su nedefinisani
 
     End Sub

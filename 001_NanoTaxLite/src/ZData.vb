@@ -115,8 +115,7 @@ Public Class Zdata : Inherits PAIPS
         End Get
         Set(ByVal value As Short)
             _TotalPrinterDisconn = value
-            ' Written as 09, this is the integer 9.
-            SetvalueInt16(NTLTABLETYPE.ZDATA, 09, value)
+            SetvalueInt16(NTLTABLETYPE.ZDATA, 9, value)
         End Set
     End Property
 
