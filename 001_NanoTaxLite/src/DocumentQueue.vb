@@ -3,19 +3,19 @@ Imports System.Threading
 Public Class DocumentQueue
     Private list As Queue(Of Document)
 
-    Private o As Object
+    Private listLock As Object
     Private _wait As AutoResetEvent
 
     Public Sub New()
         list = New Queue(Of Document)()
-        o = New Object()
+        listLock = New Object()
         _wait = New AutoResetEvent(False)
     End Sub
 
 #Region "Add/remove Items"
     Public Sub AddToQueue(ByVal doc As Document)
 
-        SyncLock o
+        SyncLock listLock
 
             If ExistInList(doc.files2delete) IsNot Nothing Then
                 Return
@@ -40,7 +40,7 @@ Public Class DocumentQueue
     Public Function GetFromQueue() As Document
         If HasItems() Then
             Dim doc As Document = Nothing
-            SyncLock o
+            SyncLock listLock
                 doc = list.Dequeue()
             End SyncLock
             Return doc
@@ -53,7 +53,7 @@ Public Class DocumentQueue
 #Region "HasItems / Wait/ Clear"
 
     Public Function HasItems() As Boolean
-        SyncLock o
+        SyncLock listLock
             Return list.Count > 0
         End SyncLock
     End Function
@@ -67,7 +67,7 @@ Public Class DocumentQueue
     End Sub
 
     Public Sub ClearQueue()
-        SyncLock o
+        SyncLock listLock
             list.Clear()
         End SyncLock
     End Sub
