@@ -8,7 +8,6 @@ Imports System.Net.Sockets
 ''' </summary>
 Public Class FiscalDevice
     Public Const StatusRequest As Char = "S"c
-    Private Const ETX As Byte = &H3
 
     Public Shared Event OnStatusChanged(ByVal sender As Object)
 
@@ -85,7 +84,7 @@ Public Class FiscalDevice
 
             ' The frame ends two checksum digits after ETX.
             Dim reply As New List(Of Byte)
-            Do While reply.Count < 3 OrElse reply(reply.Count - 3) <> ETX
+            Do While reply.Count < 3 OrElse reply(reply.Count - 3) <> SendPacket.ETX
                 Dim b As Integer = stream.ReadByte()
                 If b < 0 Then Return Nothing
                 reply.Add(CByte(b))

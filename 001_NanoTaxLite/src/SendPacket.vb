@@ -16,7 +16,7 @@ Public Class SendPacket
     ''' Every field starts with this separator, so an empty string still adds one "/" byte.
     ''' </summary>
     Private Const FieldSeperator As Byte = &H2F ' "/" 
-    Private Const ETX As Byte = &H3
+    Public Const ETX As Byte = &H3
     Private Const STX As Byte = &H2
     Private aFields As List(Of Byte) = New List(Of Byte)
     Private bRequestCode As Byte
